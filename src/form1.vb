@@ -196,7 +196,7 @@ Public Class form1
     Public Sub CALCUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CALCUL.Click
 
 
-        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" Then
+        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" And TEMPERATURE.Text <> "" Then
 
             ' These warnings are only displayed; the results below are still computed.
             If NbSUBS.Text <> "" And CDbl(NbSUBS.Text) < 3 Then
@@ -325,7 +325,7 @@ Public Class form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" Then
+        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" And TEMPERATURE.Text <> "" Then
 
             RENSEIGNER_LES_CASES.Visible = False
             Dim ligne As ListViewItem

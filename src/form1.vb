@@ -196,7 +196,7 @@ Public Class form1
     Public Sub CALCUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CALCUL.Click
 
 
-        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" And TEMPERATURE.Text <> "" Then
+        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" And IsNumeric(TEMPERATURE.Text) Then
 
             ' These warnings are only displayed; the results below are still computed.
             If NbSUBS.Text <> "" And CDbl(NbSUBS.Text) < 3 Then
@@ -231,7 +231,7 @@ Public Class form1
     End Sub
 
     Private Sub Label4_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ERREUR.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Errreur"
         ToolTip.Show("La position du sub n'est pas correcte", ERREUR, 50, -70, 2000)
@@ -243,49 +243,49 @@ Public Class form1
 
 
     Private Sub ANGLE_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ANGLE.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Angle"
         ToolTip.Show("Entrer l'angle d'ouverture à -6db (en °) ", Label1, 0, -40, 2000)
     End Sub
 
     Private Sub LONGUEUR_LIGNE_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles LONGUEUR_LIGNE.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Longueur de la ligne"
         ToolTip.Show("Entrer la distance entre les axes des 2 subs les plus éloignés ", LONGUEUR_LIGNE, 0, -55, 4000)
     End Sub
 
     Private Sub SUB_POSITION_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles SUB_POSITION.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Position du sub"
         ToolTip.Show("Entrer la distance en mètres entre l'axe du sub et l'axe de la ligne ", SUB_POSITION, 0, -60, 4000)
     End Sub
 
     Private Sub label8_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label8.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Fréquence maxi"
         ToolTip.Show("Ne pas utiliser la ligne au dela de cette fréquence ", Label7, 0, -50, 4000)
     End Sub
 
     Private Sub Label_Entraxes_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_Entraxes.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Entraxe"
         ToolTip.Show("Donne l'entraxe à respecter pour obtenir une ligne régulière  ", BOX_ENTRAXE, 0, -50, 4000)
     End Sub
 
     Private Sub Label_delai_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_delai.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Délai"
         ToolTip.Show("Donne le délai à appliquer par rapport au sub placé à l'axe de la ligne  ", DELAI, 0, -60, 4000)
     End Sub
 
     Private Sub label5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label5.MouseHover
-        Dim ToolTip As New ToolTip
+        Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Fréquence mini"
         ToolTip.Show("La directivité n'est pas contrôlée en dessous de cette fréquence ", Label4, 0, -50, 4000)
@@ -325,7 +325,7 @@ Public Class form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" And TEMPERATURE.Text <> "" Then
+        If LONGUEUR_LIGNE.Text <> "" And SUB_POSITION.Text <> "" And NbSUBS.Text <> "" And ANGLE.Text <> "" And IsNumeric(TEMPERATURE.Text) Then
 
             RENSEIGNER_LES_CASES.Visible = False
             Dim ligne As ListViewItem

@@ -92,12 +92,14 @@ Public Class form1Tests
     <Fact>
     Public Sub Case_vide_avertit_sans_calcul()
         Using f = Ouvrir()
-            f.TEMPERATURE.Text = ""
-            f.CALCUL.PerformClick()
-            f.Button1.PerformClick()
-            Assert.True(f.RENSEIGNER_LES_CASES.Visible)
-            Assert.Equal("", f.BOX_ENTRAXE.Text)
-            Assert.Equal(1, f.ListView1.Items.Count)
+            For Each temperature In {"", "-"}
+                f.TEMPERATURE.Text = temperature
+                f.CALCUL.PerformClick()
+                f.Button1.PerformClick()
+                Assert.True(f.RENSEIGNER_LES_CASES.Visible)
+                Assert.Equal("", f.BOX_ENTRAXE.Text)
+                Assert.Equal(1, f.ListView1.Items.Count)
+            Next
         End Using
     End Sub
 

@@ -146,7 +146,6 @@ Public Class form1
     Public Function calcul_delai(ByVal LONGUEUR_LIGNE As Double, ByVal ANGLE As Integer, ByVal SUB_POSITION As Double) As Double
 
 
-        Dim DELAI_M As Double
         Dim A As Double
         Dim B As Double
         Dim C As Double
@@ -159,9 +158,7 @@ Public Class form1
         α = System.Math.Asin(SUB_POSITION / A)
         B = A - (Math.Cos(α) * A)
 
-        DELAI_M = B
-
-        Return DELAI_M
+        Return B
 
 
     End Function
@@ -230,7 +227,7 @@ Public Class form1
         End If
     End Sub
 
-    Private Sub Label4_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ERREUR.MouseHover
+    Private Sub ERREUR_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ERREUR.MouseHover
         Static ToolTip As New ToolTip
         ToolTip.IsBalloon = True
         ToolTip.ToolTipTitle = "Errreur"
@@ -313,7 +310,7 @@ Public Class form1
         Using choix As New SaveFileDialog()
             choix.Title = "Sauvegarder"
             If choix.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim no_impot As String = choix.FileName
+                Dim nom_fichier As String = choix.FileName
             End If
 
         End Using
@@ -342,7 +339,7 @@ Public Class form1
                 ' here is rounded to 2 decimals; the delay column uses the unrounded value.
                 ligne.SubItems.Add(CStr((CDbl(LONGUEUR_LIGNE.Text) / 2) - ((j - 1) * (CDbl(Calcul_entraxe(CInt(NbSUBS.Text), CDbl(LONGUEUR_LIGNE.Text)).ToString("0.00"))))))
                 ' Asin is odd and Cos is even, so subs at ±x get the same delay.
-                ligne.SubItems.Add(calcul_delai_ms(CDbl(LONGUEUR_LIGNE.Text), CInt(ANGLE.Text), (CDbl(LONGUEUR_LIGNE.Text) / 2) - (j - 1) * Calcul_entraxe(CInt(NbSUBS.Text), CDbl(LONGUEUR_LIGNE.Text)), Calcul_vitesse_du_son(CDbl(TEMPERATURE.Text))).ToString("0.00").ToString)
+                ligne.SubItems.Add(calcul_delai_ms(CDbl(LONGUEUR_LIGNE.Text), CInt(ANGLE.Text), (CDbl(LONGUEUR_LIGNE.Text) / 2) - (j - 1) * Calcul_entraxe(CInt(NbSUBS.Text), CDbl(LONGUEUR_LIGNE.Text)), Calcul_vitesse_du_son(CDbl(TEMPERATURE.Text))).ToString("0.00"))
                 Me.ListView1.Items.Add(ligne)
             Next j
         Else
